@@ -7,7 +7,7 @@ Namespace Global.Scripting
 
     Public Class FileSystemObject
 
-        Public Function CreateTextFile(ByVal FileName As String, Optional ByVal Overwrite As Boolean = True) As System.IO.StreamWriter
+        Public Function CreateTextFile(ByVal FileName As String, ByVal Overwrite As Boolean) As System.IO.StreamWriter
             Return New System.IO.StreamWriter(New System.IO.FileStream(FileName, If(Overwrite, System.IO.FileMode.Create, System.IO.FileMode.CreateNew)))
         End Function
 
