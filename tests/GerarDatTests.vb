@@ -131,14 +131,14 @@ Public Class GerarDatTests
     End Sub
 
     ''' <summary>
-    ''' Weld width 1 with A = 5.08, t_A = 1.27 gives nn1_x = 5.08 / 1.27 + 1 = 5: the middle three
-    ''' columns are tied, 3 * 10 RBE2, and 2 * 10 CGAP remain.
+    ''' Weld width 1 with A = 5.08, t_A = 1.27 gives nn1_x = 5.08 / 1.27 + 1 = 5, whatever the flange
+    ''' count says: the middle three columns are tied, 3 * 10 RBE2, and 2 * 10 CGAP remain.
     ''' </summary>
     <Fact>
     Sub FSWComZTA()
         Using f = AbrirFSW()
             Marcar(f, "CheckBoxL1C3")
-            Preencher(f, "BoxL3C1=5.08", "BoxL10C3=1", "BoxL11C3=0.5")
+            Preencher(f, "BoxL3C1=5.08", "BoxL7C3=2", "BoxL10C3=1", "BoxL11C3=0.5")
             Assert.Equal({"Arq ZTA.DAT: GERADO"}, Gerar(f, "ZTA.DAT"))
         End Using
         Dim deck = Linhas("ZTA.DAT")
