@@ -22,7 +22,14 @@ Public Class GerarDatTests
         Return Clicar(f, "ButtonDAT")
     End Function
 
-    Function Linhas(ByVal nome As String) As String()
+    ''' <summary>
+    ''' Generates the deck from the window, which must say it was written, closes the window and
+    ''' returns the deck's lines.
+    ''' </summary>
+    Function GerarDeck(ByVal f As PanelTool, ByVal nome As String) As String()
+        Using f
+            Assert.Equal({"Arq " & nome & ": GERADO"}, Gerar(f, nome))
+        End Using
         Return IO.File.ReadAllLines(IO.Path.Combine(pasta, nome))
     End Function
 
@@ -63,10 +70,7 @@ Public Class GerarDatTests
     ''' </summary>
     <Fact>
     Sub ContatoNaoLinearFSW()
-        Using f = AbrirFSW()
-            Assert.Equal({"Arq NLFSW.DAT: GERADO"}, Gerar(f, "NLFSW.DAT"))
-        End Using
-        Dim deck = Linhas("NLFSW.DAT")
+        Dim deck = GerarDeck(AbrirFSW(), "NLFSW.DAT")
         Assert.Equal("SOL 105", deck(0))
         Assert.Contains("SPC = 1", deck)
         Assert.DoesNotContain("MPC = 2", deck)
@@ -84,10 +88,7 @@ Public Class GerarDatTests
     ''' </summary>
     <Fact>
     Sub ContatoNaoLinearRebite()
-        Using f = AbrirRebite()
-            Assert.Equal({"Arq NLREB.DAT: GERADO"}, Gerar(f, "NLREB.DAT"))
-        End Using
-        Dim deck = Linhas("NLREB.DAT")
+        Dim deck = GerarDeck(AbrirRebite(), "NLREB.DAT")
         Assert.Equal({8, 18, 28, 38, 48, 63, 73, 83, 93, 103}, Campo(deck, "CELAS2", 3).Distinct())
         Assert.Equal(30, Cartoes(deck, "CELAS2").Length)
         Assert.Equal({3, 53, 58, 108}, Campo(deck, "RBE2", 2))
@@ -99,11 +100,9 @@ Public Class GerarDatTests
     ''' </summary>
     <Fact>
     Sub ContatoLinearFSW()
-        Using f = AbrirFSW()
-            Marcar(f, "CheckBoxL1C1")
-            Assert.Equal({"Arq LFSW.DAT: GERADO"}, Gerar(f, "LFSW.DAT"))
-        End Using
-        Dim deck = Linhas("LFSW.DAT")
+        Dim f = AbrirFSW()
+        Marcar(f, "CheckBoxL1C1")
+        Dim deck = GerarDeck(f, "LFSW.DAT")
         Assert.Contains("SPC = 20", deck)
         Assert.Contains("MPC = 2", deck)
         Assert.Contains("SPCADD,20,1,2", deck)
@@ -119,11 +118,9 @@ Public Class GerarDatTests
 
     <Fact>
     Sub ContatoLinearRebite()
-        Using f = AbrirRebite()
-            Marcar(f, "CheckBoxL1C1")
-            Assert.Equal({"Arq LREB.DAT: GERADO"}, Gerar(f, "LREB.DAT"))
-        End Using
-        Dim deck = Linhas("LREB.DAT")
+        Dim f = AbrirRebite()
+        Marcar(f, "CheckBoxL1C1")
+        Dim deck = GerarDeck(f, "LREB.DAT")
         Assert.Equal({8, 18, 28, 38, 48, 63, 73, 83, 93, 103}, Campo(deck, "CELAS2", 3).Distinct())
         Assert.Equal({3, 53, 58, 108}, Campo(deck, "RBE2", 2))
         Assert.Equal(96, Cartoes(deck, "SPOINT").Length)
@@ -136,12 +133,10 @@ Public Class GerarDatTests
     ''' </summary>
     <Fact>
     Sub FSWComZTA()
-        Using f = AbrirFSW()
-            Marcar(f, "CheckBoxL1C3")
-            Preencher(f, "BoxL3C1=5.08", "BoxL7C3=2", "BoxL10C3=1", "BoxL11C3=0.5")
-            Assert.Equal({"Arq ZTA.DAT: GERADO"}, Gerar(f, "ZTA.DAT"))
-        End Using
-        Dim deck = Linhas("ZTA.DAT")
+        Dim f = AbrirFSW()
+        Marcar(f, "CheckBoxL1C3")
+        Preencher(f, "BoxL3C1=5.08", "BoxL7C3=2", "BoxL10C3=1", "BoxL11C3=0.5")
+        Dim deck = GerarDeck(f, "ZTA.DAT")
         Assert.Equal(30, Cartoes(deck, "RBE2").Length)
         Assert.Equal({2, 3, 4, 7, 8, 9}, Campo(deck, "RBE2", 2).Take(6))
         Assert.Equal(20, Cartoes(deck, "CGAP").Length)
