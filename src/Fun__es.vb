@@ -34,12 +34,12 @@ Module Funções
     Public Sub PBAR(ByVal PID As Integer, ByVal MID As Integer, ByVal A As Double, ByVal I1 As Double, ByVal I2 As Double, ByVal J As Double, ByVal h_flange As Double, ByVal b_flange As Double)
         ' The trailing "+" and the leading "+" on the next line join both lines into one entry, so
         ' keep each pair together.
-        m = "PBAR," + Trim(Str(PID)) + "," + Trim(Str(MID)) + "," + Sci(A) + "," + Sci(I1) + "," + Sci(I2) + "," + Sci(J) + "," + Sci(0.0#) + " ,+"
+        m = "PBAR," + Trim(Str(PID)) + "," + Trim(Str(MID)) + "," + Sci(A) + "," + Sci(I1) + "," + Sci(I2) + "," + Sci(J) + "," + Sci(0.0#) + ", ,+"
         arq.WriteLine(m)
 
         ' Stress recovery points C, D, E and F sit at the section corners. h_flange 10 and
         ' b_flange 4 give (-5,2), (-5,-2), (5,-2) and (5,2).
-        m = "+," + Sci(-0.5 * h_flange) + "," + Sci(0.5 * b_flange) + "," + Sci(-0.5 * h_flange) + "," + Sci(-0.5 * b_flange) + "," + Sci(0.5 * h_flange) + "," + Sci(-0.5 * b_flange) + "," + Sci(0.5 * h_flange) + "," + Sci(0.5 * b_flange) + ",,+"
+        m = "+," + Sci(-0.5 * h_flange) + "," + Sci(0.5 * b_flange) + "," + Sci(-0.5 * h_flange) + "," + Sci(-0.5 * b_flange) + "," + Sci(0.5 * h_flange) + "," + Sci(-0.5 * b_flange) + "," + Sci(0.5 * h_flange) + "," + Sci(0.5 * b_flange) + ",+"
         arq.WriteLine(m)
 
         m = "+, , ," + Sci(0.0#)
@@ -190,12 +190,12 @@ Module Funções
     ''' Four-decimal mantissa: 1234.5 gives "1.2345E+3" and 0 gives "0.0000E+0".
     ''' </summary>
     Public Function Sci(ByVal numero As Double) As String
-        m = Format(numero, "0.0000E+0")
+        m = numero.ToString("0.0000E+0", Globalization.CultureInfo.InvariantCulture)
         Return Trim(m)
     End Function
 
     Public Function Sci1d(ByVal numero As Double) As String
-        m = Format(numero, "0.0")
+        m = numero.ToString("0.0", Globalization.CultureInfo.InvariantCulture)
         Return Trim(m)
     End Function
 
@@ -203,7 +203,7 @@ Module Funções
     ''' 1500 gives "1.50E+3".
     ''' </summary>
     Public Function Sci2d(ByVal numero As Double) As String
-        m = Format(numero, "0.00E+0")
+        m = numero.ToString("0.00E+0", Globalization.CultureInfo.InvariantCulture)
         Return Trim(m)
     End Function
 

@@ -142,7 +142,7 @@ Public Class PanelTool
         lZTA = CInt(Val(BoxL10C3.Text))
         kz = 1
         If CheckBoxL1C3.Checked = True Then
-            If lZTA > 0 Then
+            If lZTA > 0 And Dim_tA > 0 Then
                 ' Sizes flange columns so one element spans about lZTA * t_A. Example: A = 19.05,
                 ' t_A = 1.27, lZTA = 1 gives 15 + 1 = 16, then 17 below.
                 nn1_x = CInt(Math.Round(Dim_A / (lZTA * Dim_tA)) + 1)
@@ -171,8 +171,9 @@ Public Class PanelTool
             dados_OK = False
         End If
 
-        If Val(BoxL8C3.Text) <= 0 Or Val(BoxL8C3.Text) <> Math.Round(Val(BoxL8C3.Text)) Then
-            MessageBox.Show("Var EL entre reforçadores: INTEIRO > 0", "Ops!!!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        ' At least two, so that each bay has interior nodes between the stiffener blocks.
+        If Val(BoxL8C3.Text) <= 1 Or Val(BoxL8C3.Text) <> Math.Round(Val(BoxL8C3.Text)) Then
+            MessageBox.Show("Var EL entre reforçadores: INTEIRO > 1", "Ops!!!", MessageBoxButtons.OK, MessageBoxIcon.Error)
             dados_OK = False
         End If
 
@@ -872,7 +873,7 @@ Public Class PanelTool
             no1 = i
             no2 = n_ref * nn1_y * nn1_x + i
 
-            If CheckBoxL1C3.Checked Then
+            If CheckBoxL1C3.Checked And lZTA > 0 Then
                 If i <> n_sec1 And i <> n_sec1 - 1 And i <> n_sec1 + 1 Then ' tem elemento de contato
                     SPOINT(no3, no3 + 1) ' gera nó no plano transladado para a direita
                     SUPORT(no3) ' travamento da translação na direção x
@@ -886,7 +887,7 @@ Public Class PanelTool
                 End If
             End If
 
-            If (Not CheckBoxL1C3.Checked) Then
+            If (Not CheckBoxL1C3.Checked) Or lZTA = 0 Then
                 If i <> n_sec1 Then ' tem elemento de contato
                     SPOINT(no3, no3 + 1) ' gera nó no plano transladado para a direita
                     SUPORT(no3) ' travamento da translação na direção x

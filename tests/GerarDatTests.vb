@@ -67,10 +67,18 @@ Public Class GerarDatTests
     ''' <summary>
     ''' Grids 2 * 25 skin + 2 * 25 foot + 3 * 5 between + 2 * 4 * 5 web = 155; plates 32 + 32 + 4 * 4
     ''' + 32 = 112; one bar per web row, 2 * 4 = 8. One weld tie per row: 10 RBE2, 50 - 10 CGAP.
+    ''' Written under a culture with a decimal comma, which must not split a number in two fields.
     ''' </summary>
     <Fact>
     Sub ContatoNaoLinearFSW()
-        Dim deck = GerarDeck(AbrirFSW(), "NLFSW.DAT")
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        Dim deck As String()
+        Try
+            deck = GerarDeck(AbrirFSW(), "NLFSW.DAT")
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
         Assert.Equal("SOL 105", deck(0))
         Assert.Contains("SPC = 1", deck)
         Assert.DoesNotContain("MPC = 2", deck)
@@ -79,6 +87,9 @@ Public Class GerarDatTests
         Assert.Equal(8, Cartoes(deck, "CBAR").Length)
         Assert.Equal(40, Cartoes(deck, "CGAP").Length)
         Assert.Equal({3, 8, 13, 18, 23, 28, 33, 38, 43, 48}, Campo(deck, "RBE2", 2))
+        Assert.All(Cartoes(deck, "GRID"), Sub(l) Assert.Equal(7, l.Split(","c).Length))
+        ' A card that goes on, PBAR's first two lines among them, has its "+" in field 10.
+        Assert.All(deck.Where(Function(l) l.EndsWith("+")), Sub(l) Assert.Equal(10, l.Split(","c).Length))
     End Sub
 
     ''' <summary>
@@ -141,6 +152,14 @@ Public Class GerarDatTests
         Assert.Equal({2, 3, 4, 7, 8, 9}, Campo(deck, "RBE2", 2).Take(6))
         Assert.Equal(20, Cartoes(deck, "CGAP").Length)
         Assert.StartsWith("MAT1,3,3.5510E+4,", Cartoes(deck, "MAT1")(2))
+
+        ' Weld width 0 keeps the flange count and one tie per row, in linear contact too.
+        f = AbrirFSW()
+        Marcar(f, "CheckBoxL1C1")
+        Marcar(f, "CheckBoxL1C3")
+        Preencher(f, "BoxL10C3=0", "BoxL11C3=1")
+        deck = GerarDeck(f, "ZTA0.DAT")
+        Assert.Equal({3, 8, 13, 18, 23, 28, 33, 38, 43, 48}, Campo(deck, "RBE2", 2))
     End Sub
 
     <Fact>
@@ -148,7 +167,14 @@ Public Class GerarDatTests
         Using f = Abrir()
             Preencher(f, "BoxL1C1=0")
             Assert.Equal({"Var a: REAL > 0"}, Gerar(f, "A.DAT"))
-            Preencher(f, "BoxL1C1=700", "BoxL9C3=3")
+            ' One element between stiffeners leaves a bay with no interior nodes.
+            Preencher(f, "BoxL1C1=700", "BoxL8C3=1")
+            Assert.Equal({"Var EL entre reforçadores: INTEIRO > 1"}, Gerar(f, "UM.DAT"))
+            ' With a weld width, an empty t_A is reported, not divided by.
+            Marcar(f, "CheckBoxL1C3")
+            Preencher(f, "BoxL8C3=48", "BoxL3C2=", "BoxL10C3=1", "BoxL11C3=1")
+            Assert.Equal({"Var t_A: REAL > 0"}, Gerar(f, "TA.DAT"))
+            Preencher(f, "BoxL3C2=1.27", "BoxL9C3=3")
             Marcar(f, "CheckBoxL2C2")
             Assert.Equal({"Var EL entre rebites: INTEIRO PAR > 0"}, Gerar(f, "REB.DAT"))
             Marcar(f, "CheckBoxL1C2")
