@@ -1186,7 +1186,7 @@ Public Class PanelTool
         Hint.Text = ""
     End Sub
 
-    Private Sub CheckBoxL3C1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxL1C3.CheckedChanged
+    Private Sub CheckBoxL1C3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxL1C3.CheckedChanged
         If CheckBoxL1C3.Checked = True Then
             LabelL10C3.Enabled = True
             BoxL10C3.Enabled = True
