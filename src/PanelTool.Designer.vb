@@ -63,7 +63,7 @@ Partial Class PanelTool
         Me.BoxL8C3 = New System.Windows.Forms.TextBox
         Me.TextBoxDAT = New System.Windows.Forms.TextBox
         Me.DIR = New System.Windows.Forms.Label
-        Me.Comentario = New System.Windows.Forms.FolderBrowserDialog
+        Me.FolderBrowserDialogDIR = New System.Windows.Forms.FolderBrowserDialog
         Me.ButtonDIR = New System.Windows.Forms.Button
         Me.LabelDIR = New System.Windows.Forms.Label
         Me.DAT = New System.Windows.Forms.Label
@@ -774,7 +774,7 @@ Partial Class PanelTool
     Friend WithEvents BoxL8C3 As System.Windows.Forms.TextBox
     Friend WithEvents TextBoxDAT As System.Windows.Forms.TextBox
     Friend WithEvents DIR As System.Windows.Forms.Label
-    Friend WithEvents Comentario As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents FolderBrowserDialogDIR As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents ButtonDIR As System.Windows.Forms.Button
     Friend WithEvents LabelDIR As System.Windows.Forms.Label
     Friend WithEvents DAT As System.Windows.Forms.Label

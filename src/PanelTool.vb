@@ -1067,8 +1067,8 @@ Public Class PanelTool
     End Sub
 
     Private Sub ButtonDIR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDIR.Click
-        If Comentario.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            LabelDIR.Text = Comentario.SelectedPath
+        If FolderBrowserDialogDIR.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            LabelDIR.Text = FolderBrowserDialogDIR.SelectedPath
         End If
     End Sub
 
