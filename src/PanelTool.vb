@@ -351,9 +351,6 @@ Public Class PanelTool
         Dim x As Double, y As Double ' coordenadas
         Dim i As Integer, j As Integer, ix As Integer
 
-        'matriz de nós
-        ndmax = ndmax
-
         'distanciamento de elementos
         ds1_x = (b_aba) / (nn1_x - 1)  'distanciamento dos nós do revestimento sob o reforçador sentido x
         ds1_y = a / (nn1_y - 1)       'distanciamento dos nós do revestimento sob o reforçador sentido y
@@ -413,9 +410,6 @@ Public Class PanelTool
         Dim ds2_y As Double ' distanciamento de elementos de placa da aba dos reforçadores
         Dim x As Double, y As Double ' coordenadas
         Dim i As Integer, j As Integer, ix As Integer 'índices dos for
-
-        'matriz de nós
-        ndmax = ndmax
 
         'distanciamento de elementos
         ds2_x = (b_aba) / (nn1_x - 1)  'distanciamento longitudinal dos elementos de placa
@@ -585,9 +579,6 @@ Public Class PanelTool
         Dim x As Double, y As Double ' coordenadas
         Dim i As Integer, j As Integer, ix As Integer
 
-        'matriz de nós
-        ndmax = ndmax
-
         'distanciamento de elementos
         ds1_x = ((b - b_aba) / (n_ref - 1) - b_aba) / (nn2_x - 1)  'distanciamento dos nós do revestimento entre reforçadores sentido x
         ds1_y = a / (nn1_y - 1)       'distanciamento dos nós do revestimento entre reforçadores sentido y
@@ -665,9 +656,6 @@ Public Class PanelTool
         Dim ds2_y As Double ' distanciamento de elementos de placa da alma dos reforçadores
         Dim x As Double, y As Double, z As Double ' coordenadas
         Dim i As Integer, j As Integer, ix As Integer 'índices dos for
-
-        'matriz de nós
-        ndmax = ndmax
 
         'distanciamento de elementos
         ds2_y = a / (nn1_y - 1)        'distanciamento transversal dos elementos
